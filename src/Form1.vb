@@ -48,7 +48,7 @@ Public Class Form1
                 DataGridView1.Rows(i).Cells(2).Value = PE2
             End If
         Next
-        For i2 As Integer = 0 To DataGridView1.Rows.Count - 2
+        For i2 As Integer = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(i2).Cells(1).Value = Nothing Or DataGridView1.Rows(i2).Cells(0).Value = Nothing Then
                 DataGridView1.Rows(i2).Cells(3).Value = Nothing
             Else
