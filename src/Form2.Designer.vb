@@ -35,12 +35,13 @@ Partial Class Form2
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(484, 361)
         Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabStop = False
         Me.TextBox1.Text = "Kolumna Dane: wartości rzeczywiste. Kolumna Prognozy: prognozy." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Dane można wpisać, wkleić (prawy przycisk myszy i Wklej albo Ctrl+V) lub przeciągnąć z arkusza kalkulacyjnego." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Przy wklejaniu program pyta o znak separatora (puste pole: jedna wartość w wierszu), a potem o kolumnę: 0 - Dane, 1 - Prognozy, 2 - obie kolumny (pary oddzielone tabulatorem)." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Dla kolumny 1 podaje się wcięcie: o ile wierszy w dół przesunąć prognozy." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "Przy przeciąganiu program pyta tylko o kolumnę." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "Przy przeciąganiu program nie pyta o separator." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Kopiuj (prawy przycisk myszy) albo Ctrl+C kopiuje zaznaczone komórki do schowka." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Oblicz liczy dla każdego wiersza:" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
