@@ -122,7 +122,7 @@ Public Class Form1Tests
     Public Sub CtrlVPastesAndCtrlCCopiesThroughTheKeyboard()
         Using form = Open()
             Clipboard.SetText("3" & Environment.NewLine & "4")
-            Dim prompts = Answer("", "0")
+            Answer("", "0")
             form.DataGridView1.CurrentCell = Nothing
             form.DataGridView1.Focus()
             Xdo("keydown ctrl")
