@@ -172,4 +172,30 @@ Public Class Form1Tests
             End Try
         End Using
     End Sub
+
+    ' Mono 6.8 runs the address itself as a program found on PATH: a recorder stands in for the browser.
+    <Fact>
+    Public Sub TheLinkOpensTheSite()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim browser As String = IO.Path.Combine(folder, "http:", "www.forecast-tools.example")
+        Dim opened As String = IO.Path.Combine(folder, "opened")
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(browser))
+        IO.File.WriteAllText(browser, $"#!/bin/sh{vbLf}echo ""$0"" > '{opened}'{vbLf}")
+        Process.Start("chmod", $"+x ""{browser}""").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            Using form = Open()
+                ClickAt(form.LinkLabel1, 20, 6, 1)
+                For i As Integer = 1 To 20
+                    If IO.File.Exists(opened) AndAlso New IO.FileInfo(opened).Length > 0 Then Exit For
+                    Pump()
+                Next
+                Assert.Equal(folder & "/http://www.forecast-tools.example", IO.File.ReadAllText(opened).Trim())
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
