@@ -1,5 +1,6 @@
 Public Class Form1
     Dim wciecie As String
+    Dim ctxm As ContextMenuStrip
     ''' <summary>
     ''' Clears every row, including the last totals row, and restores the placeholder row that the
     ''' calculation turned off. The E and PE columns stay.
@@ -242,7 +243,8 @@ Public Class Form1
 
         ' A new menu is built on every right-click. The Tag tells menuChoice which item was
         ' picked: 1 for paste, 2 for copy.
-        Dim ctxm As New ContextMenuStrip
+        If ctxm IsNot Nothing Then ctxm.Dispose()
+        ctxm = New ContextMenuStrip
 
         ' Add menu items.
         Dim item As ToolStripItem = ctxm.Items.Add("Wklej")
