@@ -1,5 +1,4 @@
 Public Class Form1
-    Dim wciecie As String
     Dim ctxm As ContextMenuStrip
     ''' <summary>
     ''' Clears every row, including the last totals row, and restores the placeholder row that the
@@ -147,7 +146,6 @@ Public Class Form1
     End Sub
 
     Private Sub DataGridView1_DragEnter(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles DataGridView1.DragEnter
-        Dim formats As String() = e.Data.GetFormats()
         ' Only text drops are accepted; DragDrop reads the "Text" format without checking for it.
         If e.Data.GetDataPresent("Text") Then
             e.Effect = DragDropEffects.Copy ' Show the copy cursor. 
@@ -169,7 +167,6 @@ Public Class Form1
             Dim choice As String = InputBox("W którą kolumnę chcesz wstawić nowe dane? " & vbCrLf & "0-pierwsza kolumna z lewej" & vbCrLf & "1-druga kolumna z lewej" & vbCrLf & "2-dwie kolumny." & vbCrLf)
             If IsNumeric(choice) = True Then
                 If choice <> "" And CDbl(choice) >= 0 And CDbl(choice) <= 2 Then
-                    Dim DATA As New List(Of Double)
                     If CDbl(choice) = 0 Then
                         Dim Columna As Int32 = Convert.ToInt32(choice)
                         For i As Int32 = 0 To Lines.Length - 1
@@ -282,7 +279,6 @@ Public Class Form1
                     Dim choice2 As String = InputBox("W którą kolumnę chcesz wstawić nowe dane? " & vbCrLf & "0-pierwsza kolumna z lewej" & vbCrLf & "1-druga kolumna z lewej" & vbCrLf & "2-dwie kolumny." & vbCrLf)
                     If IsNumeric(choice2) = True Then
                         If choice2 <> "" And CDbl(choice2) >= 0 And CDbl(choice2) <= 2 Then
-                            Dim DATA As New List(Of Double)
                             If CDbl(choice2) = 0 Then
                                 Dim Columna As Int32 = Convert.ToInt32(choice2)
                                 For i As Int32 = 0 To Lines.Length - 1
@@ -392,7 +388,6 @@ Public Class Form1
                             Dim choice As String = InputBox("W którą kolumnę chcesz wstawić nowe dane? " & vbCrLf & "0-pierwsza kolumna z lewej" & vbCrLf & "1-druga kolumna z lewej" & vbCrLf & "2-dwie kolumny." & vbCrLf)
                             If IsNumeric(choice) = True Then
                                 If choice <> "" And CDbl(choice) >= 0 And CDbl(choice) <= 2 Then
-                                    Dim DATA As New List(Of Double)
                                     If CDbl(choice) = 0 Then
                                         Dim Columna As Int32 = Convert.ToInt32(choice)
                                         For i As Int32 = 0 To Lines.Length - 1
