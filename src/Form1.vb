@@ -44,8 +44,7 @@ Public Class Form1
                 ' error. Rounding to 14 decimals turns 1.1 - 0.8, which is 0.30000000000000004 in
                 ' Double, back into 0.3.
                 E_z += Math.Round(CDbl(DataGridView1.Rows(i).Cells(0).Value) - CDbl(DataGridView1.Rows(i).Cells(1).Value), 14)
-                Dim PE2 As Double = Math.Round(DataGridView1.Rows(i).Cells(0).Value - DataGridView1.Rows(i).Cells(1).Value, 14)
-                DataGridView1.Rows(i).Cells(2).Value = PE2
+                DataGridView1.Rows(i).Cells(2).Value = Math.Round(DataGridView1.Rows(i).Cells(0).Value - DataGridView1.Rows(i).Cells(1).Value, 14)
             End If
         Next
         For i2 As Integer = 0 To DataGridView1.Rows.Count - 1
