@@ -23,7 +23,7 @@ Public Class Form1
         Dim APE As Double = 0
         Dim ilosc_E As Integer = 0
         Dim ilosc_PE As Integer = 0
-        Dim wygasle_prog As Integer = 0
+        Dim niewygasle_prog As Integer = 0
         ' Turns off the new-row placeholder so Rows.Count counts only real rows and the totals row
         ' added below ends up last. Button2 turns it back on.
         DataGridView1.AllowUserToAddRows = False
@@ -119,13 +119,13 @@ Public Class Form1
         MAPE.Text = ((APE / ilosc_PE) * 100).ToString & " " & "%"
         ' Counts rows with no actual value; the count locates the first forecast-only row below.
         For i6 As Integer = 0 To DataGridView1.Rows.Count - 2
-            If DataGridView1.Rows(i6).Cells(0).Value = Nothing Then wygasle_prog += 1
+            If DataGridView1.Rows(i6).Cells(0).Value = Nothing Then niewygasle_prog += 1
         Next
-        ' Divides MAE by the forecast in row Count - wygasle_prog - 1. That assumes the rows
+        ' Divides MAE by the forecast in row Count - niewygasle_prog - 1. That assumes the rows
         ' without an actual value sit together directly above the totals row, so this is the first
         ' forecast past the data. Example: 7 data rows, 3 forecast-only rows and the totals row
         ' make 11 rows, so row 11 - 3 - 1 = 7 is read; MAE 5 over a forecast of 250 shows "2 %".
-        Mape_dlaProg.Text = (((AE / ilosc_PE) / DataGridView1.Rows(DataGridView1.Rows.Count - wygasle_prog - 1).Cells(1).Value) * 100).ToString & " " & "%"
+        Mape_dlaProg.Text = (((AE / ilosc_PE) / DataGridView1.Rows(DataGridView1.Rows.Count - niewygasle_prog - 1).Cells(1).Value) * 100).ToString & " " & "%"
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
